@@ -89,9 +89,9 @@ Public Class Form1
 
         fili.GetFileIcons(mainpath & "\toilets", lvwPathFiles)
 
-        PictureBox1.Image = System.Drawing.Image.FromFile(mainpath & "\dfull.ico")
+        PictureBox1.Image = System.Drawing.Image.FromFile(mainpath & "/dfull.ico")
 
-        PictureBox2.Image = System.Drawing.Image.FromFile(mainpath & "\dempty.ico")
+        PictureBox2.Image = System.Drawing.Image.FromFile(mainpath & "/dempty.ico")
 
         ' These are the icon indexes written if Apply is pressed before anything is dropped.
         lastemptynum = 0
@@ -196,7 +196,7 @@ Public Class Form1
         If tfile = "" Then
         Else
             ' The item text is the file name inside the toilets folder.
-            PictureBox1.Image = System.Drawing.Image.FromFile(mainpath & "\toilets\" & tfile)
+            PictureBox1.Image = System.Drawing.Image.FromFile(mainpath & "/toilets/" & tfile)
             lastfull = tfile
         End If
 
@@ -275,7 +275,7 @@ Public Class Form1
 
         If tfile = "" Then
         Else
-            PictureBox2.Image = System.Drawing.Image.FromFile(mainpath & "\toilets\" & tfile)
+            PictureBox2.Image = System.Drawing.Image.FromFile(mainpath & "/toilets/" & tfile)
             lastempty = tfile
         End If
 

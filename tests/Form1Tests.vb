@@ -24,34 +24,21 @@ Public Class Form1Tests
         Assert.Equal("Toilet", form.TextBoxItem1.TextBox.Text)
     End Sub
 
-    <Fact>
-    Public Sub DropOnFullKeepsTheTrialIconNumber()
-        Dim preview = form.PictureBox1.Image
-        Drop(form, 6, form.PictureBox1)
-        Assert.Equal("toilet07.ico", lastfull)
-        Assert.Equal(12, lastfullnum)
-        Assert.NotSame(preview, form.PictureBox1.Image)
+    <Theory>
+    <InlineData("Full", 6, "toilet07.ico,12")>
+    <InlineData("Empty", 14, "toilet15.ico,54")>
+    Public Sub DropTakesTheTrialIconNumberAndADropWithNothingSelectedKeepsIt(ByVal slot As String, ByVal position As Integer, ByVal choice As String)
+        Dim preview = If(slot = "Full", form.PictureBox1, form.PictureBox2)
+        Dim chosen = Function() If(slot = "Full", lastfull & "," & lastfullnum, lastempty & "," & lastemptynum)
+        Dim image = preview.Image
+        Drop(form, position, preview)
+        Assert.Equal(choice, chosen())
+        Assert.NotSame(image, preview.Image)
 
-        preview = form.PictureBox1.Image
-        Drop(form, -1, form.PictureBox1)
-        Assert.Equal("toilet07.ico", lastfull)
-        Assert.Equal(12, lastfullnum)
-        Assert.Same(preview, form.PictureBox1.Image)
-    End Sub
-
-    <Fact>
-    Public Sub DropOnEmptyKeepsTheTrialIconNumber()
-        Dim preview = form.PictureBox2.Image
-        Drop(form, 14, form.PictureBox2)
-        Assert.Equal("toilet15.ico", lastempty)
-        Assert.Equal(54, lastemptynum)
-        Assert.NotSame(preview, form.PictureBox2.Image)
-
-        preview = form.PictureBox2.Image
-        Drop(form, -1, form.PictureBox2)
-        Assert.Equal("toilet15.ico", lastempty)
-        Assert.Equal(54, lastemptynum)
-        Assert.Same(preview, form.PictureBox2.Image)
+        image = preview.Image
+        Drop(form, -1, preview)
+        Assert.Equal(choice, chosen())
+        Assert.Same(image, preview.Image)
     End Sub
 
     <Fact>

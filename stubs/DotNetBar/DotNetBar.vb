@@ -299,7 +299,6 @@ Namespace Global.DevComponents.DotNetBar
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-            Controls.Clear()
             Controls.AddRange(Items.SelectMany(Function(item) item.GetControls()).ToArray())
         End Sub
     End Class

@@ -398,7 +398,7 @@ Public Class Form1
                 End If
 
                 If Me.ComboBoxItem1.ComboBoxEx.SelectedIndex = 3 Then
-                    tstr = mainpath & "\flush2.wav"
+                    tstr = mainpath & "\flush3.wav"
                 End If
 
                 If Me.ComboBoxItem1.ComboBoxEx.SelectedIndex = 4 Then
@@ -555,7 +555,7 @@ Public Class Form1
         End If
 
         If Me.ComboBoxItem1.ComboBoxEx.SelectedIndex = 3 Then
-            tstr = mainpath & "\flush2.wav"
+            tstr = mainpath & "\flush3.wav"
         End If
 
         If Me.ComboBoxItem1.ComboBoxEx.SelectedIndex = 4 Then

@@ -69,18 +69,18 @@ Public Class Form1
 
             LinkLabel1.Visible = True
 
-            CType(Me.ComboBoxItem1.ComboBoxEx, System.Windows.Forms.ComboBox).Text = " None"
+            Me.ComboBoxItem1.ComboBoxEx.Text = " None"
 
-            CType(Me.ComboBoxItem1.ComboBoxEx, System.Windows.Forms.ComboBox).Enabled = False
+            Me.ComboBoxItem1.ComboBoxEx.Enabled = False
 
         Else
-            CType(Me.ComboBoxItem1.ComboBoxEx, System.Windows.Forms.ComboBox).Text = " Flush 1"
+            Me.ComboBoxItem1.ComboBoxEx.Text = " Flush 1"
 
         End If
 
-        CType(Me.ComboBoxItem1.ComboBoxEx, System.Windows.Forms.ComboBox).BackColor = Color.WhiteSmoke
+        Me.ComboBoxItem1.ComboBoxEx.BackColor = Color.WhiteSmoke
 
-        CType(Me.ComboBoxItem1.ComboBoxEx, System.Windows.Forms.ComboBox).ForeColor = System.Drawing.Color.Black
+        Me.ComboBoxItem1.ComboBoxEx.ForeColor = System.Drawing.Color.Black
 
         ' The list is cleared first so item indexes start at 0. The drop handlers use Index as the
         ' icon number in dticon.dll, so the order the folder is listed in decides which icon is

@@ -41,11 +41,10 @@ Public Class Form1
         ' registered is 0 when the form loads, so the trial branches below run.
         registered = 0
         mainpath = My.Application.Info.DirectoryPath
-        Dim lAccess As Integer
 
         ' COM is initialized before SetBackground sends the background image message.
         If registered <> 1 Then
-            lAccess = CoInitialize(0)
+            CoInitialize(0)
 
             SetBackground()
 
@@ -501,14 +500,12 @@ Public Class Form1
             rk.Close()
 
             ' An empty path clears the sound for both schemes.
-            Dim tstr2 As String = ""
-
             rk = Registry.CurrentUser.OpenSubKey("AppEvents\Schemes\Apps\Explorer\EmptyRecycleBin\.Current", True)
-            rk.SetValue("", tstr2)
+            rk.SetValue("", "")
             rk.Close()
 
             rk = Registry.CurrentUser.OpenSubKey("AppEvents\Schemes\Apps\Explorer\EmptyRecycleBin\.Default", True)
-            rk.SetValue("", tstr2)
+            rk.SetValue("", "")
             rk.Close()
 
         Catch ex As Exception
@@ -579,9 +576,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        Dim tstr As String
-        tstr = Nothing
-        PlaySound(tstr, 0, 1)
+        PlaySound(Nothing, 0, 1)
     End Sub
 
     Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click

@@ -576,7 +576,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        PlaySound(Nothing, 0, 1)
+        PlaySound(Nothing, 0, SND_ASYNC)
     End Sub
 
     Private Sub ButtonX1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click

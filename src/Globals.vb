@@ -30,7 +30,7 @@ Module Globals
     Public Declare Function CoInitialize Lib "ole32" (ByVal pvReserved As Integer) As Integer
     Public Declare Function PlaySound Lib "winmm" Alias "PlaySoundA" (ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Integer
 
-    Private Const SND_ASYNC As Integer = &H1
+    Public Const SND_ASYNC As Integer = &H1
     Private Const SND_FILENAME As Integer = &H20000
 
     ''' <summary>

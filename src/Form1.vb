@@ -142,11 +142,9 @@ Public Class Form1
     ''' </summary>
     Private Sub PictureBox1_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureBox1.DragDrop
         Dim tfile As String = ""
-        Dim item As ListViewItem
         Dim eachItem As ListViewItem
 
         If lvwPathFiles.SelectedItems.Count > 0 Then
-            item = lvwPathFiles.SelectedItems(0)
             For Each eachItem In lvwPathFiles.SelectedItems
                 tfile = eachItem.Text
                 lastfullnum = eachItem.Index
@@ -187,8 +185,6 @@ Public Class Form1
                 End If
 
             Next eachItem
-        Else
-            item = Nothing
         End If
 
         ' An empty name means nothing was selected, so the image and the last choice are kept.
@@ -227,11 +223,9 @@ Public Class Form1
     Private Sub PictureBox2_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PictureBox2.DragDrop
         Dim tfile As String = ""
 
-        Dim item As ListViewItem
         Dim eachItem As ListViewItem
 
         If lvwPathFiles.SelectedItems.Count > 0 Then
-            item = lvwPathFiles.SelectedItems(0)
             For Each eachItem In lvwPathFiles.SelectedItems
                 tfile = eachItem.Text
                 lastemptynum = eachItem.Index
@@ -268,8 +262,6 @@ Public Class Form1
                 End If
 
             Next eachItem
-        Else
-            item = Nothing
         End If
 
         If tfile = "" Then
